@@ -88,4 +88,8 @@ Public Class frmMain
         frm.Activate()
 
     End Sub
+
+    Private Sub frmMain_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Application.Exit()
+    End Sub
 End Class

@@ -1,0 +1,10 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThrough()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.PRIVIREL.frmLogin
+        End Sub
+    End Class
+End Namespace
