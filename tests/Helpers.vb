@@ -1,7 +1,4 @@
-Imports PRIVIREL
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Shared steps of the tests: test data through dbConnection, logins through frmLogin, and the closing of the
 ''' message boxes that a step shows. Each test class closes every form it leaves open.

@@ -1,5 +1,3 @@
-Imports PRIVIREL
-
 Public Class LoginTests
     Inherits FormTest
 

@@ -1,5 +1,3 @@
-Imports PRIVIREL
-
 Public Class PasswordTests
     Inherits FormTest
 
