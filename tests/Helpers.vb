@@ -1,4 +1,5 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Shared steps of the tests: test data through dbConnection, logins through frmLogin, and the closing of the
 ''' message boxes that a step shows. Each test class closes every form it leaves open.
@@ -49,6 +50,7 @@ Public MustInherit Class FormTest
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
             frm.Dispose()
         Next
+        ' Takes up the quit message that Application.Exit leaves when the dashboard closes.
         Application.DoEvents()
     End Sub
 End Class
