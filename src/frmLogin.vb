@@ -43,7 +43,7 @@ Public Class frmLogin
             Dim Save As String = GetRegValue("Login", "Save")
             If Convert.ToBoolean(Save) Then
                 txtUserName.Text = UserID
-                txtPassword.Text = Password
+                txtPassword.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(Password), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
                 chkSavePassword.Checked = Convert.ToBoolean(Save)
             End If
 
@@ -56,7 +56,7 @@ Public Class frmLogin
     Private Sub SaveWindow()
         SetRegValue("Login", "UserID", txtUserName.Text)
         If chkSavePassword.Checked Then
-            SetRegValue("Login", "Password", txtPassword.Text)
+            SetRegValue("Login", "Password", Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(txtPassword.Text), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser)))
         Else
             SetRegValue("Login", "Password", "")
         End If
@@ -67,11 +67,11 @@ Public Class frmLogin
         Try
             Dim rkey As Microsoft.Win32.RegistryKey
             rkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software", True)
-            rkey.CreateSubKey("TSDP")
+            rkey.CreateSubKey("TSDP").Close()
             rkey.Close()
 
             rkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software" & "\" & "TSDP", True)
-            rkey.CreateSubKey(Section)
+            rkey.CreateSubKey(Section).Close()
             rkey.Close()
 
             rkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software" & "\" & "TSDP" & "\" & Section, True)
@@ -89,11 +89,11 @@ Public Class frmLogin
 
         Try
             rkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software", True)
-            rkey.CreateSubKey("TSDP")
+            rkey.CreateSubKey("TSDP").Close()
             rkey.Close()
 
             rkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software" & "\" & "TSDP", True)
-            rkey.CreateSubKey(Section)
+            rkey.CreateSubKey(Section).Close()
             rkey.Close()
 
             rkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(String.Format("Software\TSDP\{0}", Section), True)

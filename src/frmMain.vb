@@ -32,7 +32,7 @@ Public Class frmMain
         ' Counts registrations from exactly twelve months ago up to now, with the same exclusions
         ' as the licence total.
         dblTotalSales = objCon.GetCount("tblRegister", "[CustomerID]", _
-                                        " WHERE [Dealer]='" & dealerName & "' AND [Date] BETWEEN '" & (Date.Now.AddMonths(-12).ToString) & "' AND '" & (Date.Now.ToString) & "' ".ToString & stdCon2)
+                                        " WHERE [Dealer]='" & dealerName & "' AND [Date] BETWEEN '" & (Date.Now.AddMonths(-12).ToString("s")) & "' AND '" & (Date.Now.ToString("s")) & "' ".ToString & stdCon2)
 
         ' Math.Round uses banker's rounding here: 30 sales gives 2.5, which shows as 2, and 42
         ' gives 3.5, which shows as 4.

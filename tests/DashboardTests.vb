@@ -4,7 +4,7 @@ Public Class DashboardTests
     ''' <summary>
     ''' The counts follow frmMain's prefix rules: TPG1C and TVO1C keys count as licences but not as customers,
     ''' DCV1S keys as customers but not as licences, DCS1S keys as neither, nor as STANDARD. Only registrations
-    ''' of the last twelve months count towards the average sales a month.
+    ''' of the last twelve months count towards the average sales a month, whatever the date format.
     ''' </summary>
     <Fact>
     Public Sub TheDashboardCountsTheDealersRegistrations()
@@ -17,7 +17,10 @@ Public Class DashboardTests
             " ('D','DCS1S1','STANDARD',@p0,'Count Dealer'), ('V','DCV1S1','PREMIUM VAT',@p0,'Count Dealer')," &
             " ('O','OLD1','ONLINE',@p1,'Count Dealer'), ('X','STD9','STANDARD',@p0,'Other Dealer')", lastMonth, Date.Now.AddDays(-400))
         AddDealer("Count Dealer", "count", "pw5")
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         Login("count", "pw5")
+        Threading.Thread.CurrentThread.CurrentCulture = culture
 
         Dim frm As frmMain = Open(Of frmMain)()
         Dim shown = Function(box As TextBox) box.Text.Trim()

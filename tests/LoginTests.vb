@@ -41,6 +41,7 @@ Public Class LoginTests
         frm.Show()
         Assert.Equal({"save", "pw4"}, {frm.txtUserName.Text, frm.txtPassword.Text})
         Assert.True(frm.chkSavePassword.Checked)
+        Assert.NotEqual("pw4", frm.GetRegValue("Login", "Password"))
 
         Login("save", "pw4", save:=False)
         Assert.Equal("", frm.GetRegValue("Login", "Password"))
