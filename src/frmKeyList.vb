@@ -18,9 +18,8 @@ Public Class frmKeyList
             End If
 
             Dim oConnect As dbConnection = New dbConnection()
-            Dim ds As DataSet = New DataSet()
             Dim strQuery As String = "SELECT [KeyID],[Reg],[SerialKey] AS [Serial Key],[Product],[Date],[Active],[ClientID]  FROM [tblKey] WHERE [Dealer]='" & Settings.Dealer.Replace("'", "''") & "' AND [Active]='True' " & sqlCon & sqlKey & " ORDER BY [KeyID] DESC"
-            ds = oConnect.ExecuteSelectQuery(strQuery)
+            Dim ds As DataSet = oConnect.ExecuteSelectQuery(strQuery)
             Me.dgv.DataSource = ds.Tables(0)
             Me.dgv.Columns("KeyID").Visible = False
             Me.dgv.Columns("Reg").Width = 70

@@ -13,7 +13,7 @@ Public Class frmLogin
                 MsgBox("Server is not responding")
                 Exit Sub
             End If
-            Dim ds As DataSet = oCon.[ExecuteSelectQuery]("SELECT [Dealer],[ContactName],[UserID],[Password],[Active] FROM [tblDealer] WHERE [UserID]='" & txtUserName.Text.ToString().ToString().Replace("'", "''") + "' AND [Password]='" & txtPassword.Text.ToString().Replace("'", "''") & "' AND [Active]='True'")
+            Dim ds As DataSet = oCon.ExecuteSelectQuery("SELECT [Dealer],[ContactName],[UserID],[Password],[Active] FROM [tblDealer] WHERE [UserID]='" & txtUserName.Text.Replace("'", "''") & "' AND [Password]='" & txtPassword.Text.Replace("'", "''") & "' AND [Active]='True'")
 
             For Each item As DataRow In ds.Tables(0).Rows
                 blb = True

@@ -7,7 +7,7 @@ Public Class frmMain
 
         ' Doubles any single quote so a dealer name such as O'Neil stays inside the SQL string
         ' literals built below.
-        Dim dealerName As String = Settings.Dealer.ToString.ToString.Replace("'", "''")
+        Dim dealerName As String = Settings.Dealer.Replace("'", "''")
 
         Dim objCon As New dbConnection
         ' Serial keys with these prefixes are left out of the customer total.
@@ -17,7 +17,7 @@ Public Class frmMain
             " AND [SerialKey] NOT LIKE 'DCP1S%' AND [SerialKey] NOT LIKE 'DCR1S%'" & _
             " AND [SerialKey] NOT LIKE 'DCH1S%' AND [SerialKey] NOT LIKE 'DVR1S%'"
         txtTotalCustomer.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' ".ToString & stdCon).ToString.ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' " & stdCon).ToString
 
         ' The licence total and the yearly sales use this list. It also excludes DCV1S but keeps
         ' the TPG1C, TPV1C, TPO1C and TVO1C keys, so it counts more rows than the customer total.
@@ -26,13 +26,13 @@ Public Class frmMain
         " AND [SerialKey] NOT LIKE 'DCV1S%' AND [SerialKey] NOT LIKE 'DCH1S%'" & _
         " AND [SerialKey] NOT LIKE 'DVR1S%'"
         txtTotalLicense.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' ".ToString & stdCon2).ToString.ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' " & stdCon2).ToString
 
         Dim dblTotalSales As Decimal
         ' Counts registrations from exactly twelve months ago up to now, with the same exclusions
         ' as the licence total.
         dblTotalSales = objCon.GetCount("tblRegister", "[CustomerID]", _
-                                        " WHERE [Dealer]='" & dealerName & "' AND [Date] BETWEEN '" & (Date.Now.AddMonths(-12).ToString("s")) & "' AND '" & (Date.Now.ToString("s")) & "' ".ToString & stdCon2)
+                                        " WHERE [Dealer]='" & dealerName & "' AND [Date] BETWEEN '" & Date.Now.AddMonths(-12).ToString("s") & "' AND '" & Date.Now.ToString("s") & "' " & stdCon2)
 
         ' Math.Round uses banker's rounding here: 30 sales gives 2.5, which shows as 2, and 42
         ' gives 3.5, which shows as 4.
@@ -41,29 +41,29 @@ Public Class frmMain
 
         ' Each edition count leaves out the one stdCon2 prefix for that product.
         txtSTD.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='STANDARD' AND [SerialKey] NOT LIKE 'DCS1S%'").ToString.ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='STANDARD' AND [SerialKey] NOT LIKE 'DCS1S%'").ToString
 
         txtPRM.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='PREMIUM' AND [SerialKey] NOT LIKE 'DCP1S%'").ToString.ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='PREMIUM' AND [SerialKey] NOT LIKE 'DCP1S%'").ToString
 
         txtRST.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='RESTAURANT' AND [SerialKey] NOT LIKE 'DCR1S%'").ToString.ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='RESTAURANT' AND [SerialKey] NOT LIKE 'DCR1S%'").ToString
 
         ' ONLINE and ONLINE VAT have no prefix exclusion.
         txtONLINE.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='ONLINE'").ToString.ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='ONLINE'").ToString
 
         txtONLINEVAT.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='ONLINE VAT'").ToString.ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='ONLINE VAT'").ToString
 
         txtVAT.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='PREMIUM VAT' AND [SerialKey] NOT LIKE 'DCV1S%'").ToString.ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='PREMIUM VAT' AND [SerialKey] NOT LIKE 'DCV1S%'").ToString
 
         txtPHC.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='PHARMACY' AND [SerialKey] NOT LIKE 'DCH1S%'").ToString.ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='PHARMACY' AND [SerialKey] NOT LIKE 'DCH1S%'").ToString
 
         txtRVT.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='RESTAURANT VAT' AND [SerialKey] NOT LIKE 'DVR1S%'").ToString.ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' AND [Product]='RESTAURANT VAT' AND [SerialKey] NOT LIKE 'DVR1S%'").ToString
 
     End Sub
 
