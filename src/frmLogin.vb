@@ -6,7 +6,7 @@ Public Class frmLogin
             Exit Sub
         End If
 
-        Dim blb As Boolean = False
+        Dim found As Boolean = False
         Try
             Dim oCon As New dbConnection()
             If Not oCon.Test() Then
@@ -16,14 +16,14 @@ Public Class frmLogin
             Dim ds As DataSet = oCon.ExecuteSelectQuery("SELECT [Dealer],[ContactName],[UserID],[Password],[Active] FROM [tblDealer] WHERE [UserID]='" & txtUserName.Text.Replace("'", "''") & "' AND [Password]='" & txtPassword.Text.Replace("'", "''") & "' AND [Active]='True'")
 
             For Each item As DataRow In ds.Tables(0).Rows
-                blb = True
+                found = True
                 Settings.Dealer = item("Dealer").ToString()
                 Settings.UserID = item("UserID").ToString()
                 Settings.Password = item("Password").ToString()
                 SaveWindow()
             Next
 
-            If blb Then
+            If found Then
                 Dim frm As frmMain = New frmMain()
                 frm.Show()
                 frm.Activate()

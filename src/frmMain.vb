@@ -11,35 +11,35 @@ Public Class frmMain
 
         Dim objCon As New dbConnection
         ' Serial keys with these prefixes are left out of the customer total.
-        Dim stdCon As String = " AND [SerialKey] NOT LIKE 'TPG1C%'" & _
+        Dim customerExclusions As String = " AND [SerialKey] NOT LIKE 'TPG1C%'" & _
             " AND [SerialKey] NOT LIKE 'TPV1C%' AND [SerialKey] NOT LIKE 'TPO1C%'" & _
             " AND [SerialKey] NOT LIKE 'TVO1C%' AND [SerialKey] NOT LIKE 'DCS1S%'" & _
             " AND [SerialKey] NOT LIKE 'DCP1S%' AND [SerialKey] NOT LIKE 'DCR1S%'" & _
             " AND [SerialKey] NOT LIKE 'DCH1S%' AND [SerialKey] NOT LIKE 'DVR1S%'"
         txtTotalCustomer.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' " & stdCon).ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' " & customerExclusions).ToString
 
         ' The licence total and the yearly sales use this list. It also excludes DCV1S but keeps
         ' the TPG1C, TPV1C, TPO1C and TVO1C keys, so it counts more rows than the customer total.
-        Dim stdCon2 As String = " AND [SerialKey] NOT LIKE 'DCS1S%'" & _
+        Dim licenseExclusions As String = " AND [SerialKey] NOT LIKE 'DCS1S%'" & _
         " AND [SerialKey] NOT LIKE 'DCP1S%' AND [SerialKey] NOT LIKE 'DCR1S%'" & _
         " AND [SerialKey] NOT LIKE 'DCV1S%' AND [SerialKey] NOT LIKE 'DCH1S%'" & _
         " AND [SerialKey] NOT LIKE 'DVR1S%'"
         txtTotalLicense.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
-                                                       " WHERE [Dealer]='" & dealerName & "' " & stdCon2).ToString
+                                                       " WHERE [Dealer]='" & dealerName & "' " & licenseExclusions).ToString
 
-        Dim dblTotalSales As Decimal
+        Dim yearSales As Decimal
         ' Counts registrations from exactly twelve months ago up to now, with the same exclusions
         ' as the licence total.
-        dblTotalSales = objCon.GetCount("tblRegister", "[CustomerID]", _
-                                        " WHERE [Dealer]='" & dealerName & "' AND [Date] BETWEEN '" & Date.Now.AddMonths(-12).ToString("s") & "' AND '" & Date.Now.ToString("s") & "' " & stdCon2)
+        yearSales = objCon.GetCount("tblRegister", "[CustomerID]", _
+                                        " WHERE [Dealer]='" & dealerName & "' AND [Date] BETWEEN '" & Date.Now.AddMonths(-12).ToString("s") & "' AND '" & Date.Now.ToString("s") & "' " & licenseExclusions)
 
         ' Math.Round uses banker's rounding here: 30 sales gives 2.5, which shows as 2, and 42
         ' gives 3.5, which shows as 4.
-        txtASM.Text = " " & Math.Round(dblTotalSales / 12, 0).ToString
+        txtASM.Text = " " & Math.Round(yearSales / 12, 0).ToString
 
 
-        ' Each edition count leaves out the one stdCon2 prefix for that product.
+        ' Each edition count leaves out the one licenseExclusions prefix for that product.
         txtSTD.Text = " " & objCon.GetCount("tblRegister", "[CustomerID]", _
                                                        " WHERE [Dealer]='" & dealerName & "' AND [Product]='STANDARD' AND [SerialKey] NOT LIKE 'DCS1S%'").ToString
 
